@@ -10,6 +10,10 @@ Imports System.Xml.Serialization
 
 Namespace LandatorDBService
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetServiceCaseDetailsCompletedEventHandler(ByVal sender As Object, ByVal e As GetServiceCaseDetailsCompletedEventArgs)
+    
     ''' <summary>
     ''' Completion data for GetServiceCaseDetails. The reply arrives as one object array: slot 0
     ''' holds the Boolean Result and slot 1 the detail_list array. Every getter reads a fixed slot,
@@ -64,6 +68,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetServiceCaseDetailsSnCompletedEventHandler(ByVal sender As Object, ByVal e As GetServiceCaseDetailsSnCompletedEventArgs)
+    
     ''' <summary>
     ''' Same slot layout as GetServiceCaseDetailsCompletedEventArgs: 0 is Result, 1 is detail_list.
     ''' It stays a separate type so each completion handler is bound to its own operation. Changing
@@ -101,6 +109,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub UpdateImageDataCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateImageDataCompletedEventArgs)
+    
     ''' <summary>
     ''' Only slot 0 is read here: the Boolean Result of UpdateImageData. Any further values in the
     ''' reply are ignored by this type.
@@ -126,6 +138,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub DeleteImageTempDataCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteImageTempDataCompletedEventArgs)
+    
     ''' <summary>
     ''' Only slot 0 is read: the Boolean Result of DeleteImageTempData.
     ''' </summary>
@@ -149,6 +165,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub AddServiceCaseEventCompletedEventHandler(ByVal sender As Object, ByVal e As AddServiceCaseEventCompletedEventArgs)
     
     ''' <summary>
     ''' Only slot 0 is read: the Boolean Result of AddServiceCaseEvent.
@@ -174,6 +194,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub IsCameraInDBCompletedEventHandler(ByVal sender As Object, ByVal e As IsCameraInDBCompletedEventArgs)
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -194,6 +218,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetCamTypCompletedEventHandler(ByVal sender As Object, ByVal e As GetCamTypCompletedEventArgs)
     
     ''' <summary>
     ''' Layout for GetCamTyp: 0 is Result, 1 is IstTyp, 2 is SollTyp. Both strings come back as
@@ -238,6 +266,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub SetCamIstTypCompletedEventHandler(ByVal sender As Object, ByVal e As SetCamIstTypCompletedEventArgs)
+    
     ''' <summary>
     ''' Only slot 0 is read: the Boolean Result of SetCamIstTyp.
     ''' </summary>
@@ -261,6 +293,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub HasCameraServiceCaseCompletedEventHandler(ByVal sender As Object, ByVal e As HasCameraServiceCaseCompletedEventArgs)
     
     ''' <summary>
     ''' Layout for HasCameraServiceCase: 0 is Result, 1 is service_case_id, 2 is service_case_type.
@@ -304,6 +340,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetServiceCaseEinDateCompletedEventHandler(ByVal sender As Object, ByVal e As GetServiceCaseEinDateCompletedEventArgs)
+    
     ''' <summary>
     ''' Layout for GetServiceCaseEinDate: 0 is Result, 1 is ein_date.
     ''' </summary>
@@ -337,6 +377,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetServiceCaseTextCompletedEventHandler(ByVal sender As Object, ByVal e As GetServiceCaseTextCompletedEventArgs)
+    
     ''' <summary>
     ''' Layout for GetServiceCaseText: 0 is Result, 1 is text.
     ''' </summary>
@@ -367,6 +411,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetServiceCaseLastStateCompletedEventHandler(ByVal sender As Object, ByVal e As GetServiceCaseLastStateCompletedEventArgs)
     
     ''' <summary>
     ''' Layout for GetServiceCaseLastState: 0 is Result, 1 is state. A slot holding Nothing yields
@@ -400,6 +448,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub ChangeServiceCaseTypeCompletedEventHandler(ByVal sender As Object, ByVal e As ChangeServiceCaseTypeCompletedEventArgs)
+    
     ''' <summary>
     ''' Layout for ChangeServiceCaseType: 0 is Result, 1 is typ. A slot holding Nothing yields 0.
     ''' </summary>
@@ -430,6 +482,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub OpenServiceCaseCompletedEventHandler(ByVal sender As Object, ByVal e As OpenServiceCaseCompletedEventArgs)
     
     ''' <summary>
     ''' Layout for OpenServiceCase: 0 is Result, 1 is service_case_id. A slot holding Nothing yields
@@ -463,6 +519,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetDistrubtorNameCompletedEventHandler(ByVal sender As Object, ByVal e As GetDistrubtorNameCompletedEventArgs)
+    
     ''' <summary>
     ''' Layout for GetDistrubtorName: 0 is Result, 1 is d_name. The type name must match the
     ''' operation name exactly as it is spelled, so it is used as it stands.
@@ -495,6 +555,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub CloseServiceCaseAllCompletedEventHandler(ByVal sender As Object, ByVal e As CloseServiceCaseAllCompletedEventArgs)
+    
     ''' <summary>
     ''' Only slot 0 is read: the Boolean Result of CloseServiceCaseAll.
     ''' </summary>
@@ -518,6 +582,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLandatorSearchListCompletedEventHandler(ByVal sender As Object, ByVal e As GetLandatorSearchListCompletedEventArgs)
     
     ''' <summary>
     ''' Layout for GetLandatorSearchList: 0 is Result, 1 is landator_list, an array of clsLandatorSearch that
@@ -551,6 +619,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLandatorSearchList2CompletedEventHandler(ByVal sender As Object, ByVal e As GetLandatorSearchList2CompletedEventArgs)
+    
     ''' <summary>
     ''' Same layout and element type as GetLandatorSearchList. It is a separate type so the two
     ''' operations keep separate handlers.
@@ -583,6 +655,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub SaveImageInDbCompletedEventHandler(ByVal sender As Object, ByVal e As SaveImageInDbCompletedEventArgs)
+    
     ''' <summary>
     ''' Only slot 0 is read: the Boolean Result of SaveImageInDb.
     ''' </summary>
@@ -607,6 +683,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub DeleteImageInDbCompletedEventHandler(ByVal sender As Object, ByVal e As DeleteImageInDbCompletedEventArgs)
+    
     ''' <summary>
     ''' Only slot 0 is read: the Boolean Result of DeleteImageInDb.
     ''' </summary>
@@ -630,6 +710,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLandatorDataListCompletedEventHandler(ByVal sender As Object, ByVal e As GetLandatorDataListCompletedEventArgs)
     
     ''' <summary>
     ''' Layout for GetLandatorDataList: 0 is Result, 1 is data_list, an array of clsDataItemId.
@@ -662,6 +746,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLandatorDataListAllCaseCompletedEventHandler(ByVal sender As Object, ByVal e As GetLandatorDataListAllCaseCompletedEventArgs)
+    
     ''' <summary>
     ''' Same element type as GetLandatorDataList, but the property is named data_list_id, not
     ''' data_list. Code written against one type will not compile against the other by name.
@@ -693,6 +781,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLandatorDataCompletedEventHandler(ByVal sender As Object, ByVal e As GetLandatorDataCompletedEventArgs)
     
     ''' <summary>
     ''' Layout for GetLandatorData: 0 is Result, 1 is fileName, 2 is data64. Both are strings, so
@@ -737,6 +829,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLandatorDataIdCompletedEventHandler(ByVal sender As Object, ByVal e As GetLandatorDataIdCompletedEventArgs)
+    
     ''' <summary>
     ''' Same layout as GetLandatorData: 0 is Result, 1 is fileName, 2 is data64. Only the operation
     ''' behind it differs.
@@ -776,6 +872,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLanguageListCompletedEventHandler(ByVal sender As Object, ByVal e As GetLanguageListCompletedEventArgs)
+    
     ''' <summary>
     ''' Layout for GetLanguageList: 0 is Result, 1 is lngList, a String array that may be Nothing.
     ''' </summary>
@@ -806,6 +906,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetInventurPartGroupListCompletedEventHandler(ByVal sender As Object, ByVal e As GetInventurPartGroupListCompletedEventArgs)
     
     ''' <summary>
     ''' Layout for GetInventurPartGroupList: 0 is Result, 1 is PartGroupList, a String array that
@@ -839,6 +943,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetInventurPartDataListCompletedEventHandler(ByVal sender As Object, ByVal e As GetInventurPartDataListCompletedEventArgs)
+    
     ''' <summary>
     ''' Layout for GetInventurPartDataList: 0 is Result, 1 is PartDataList, an array of clsInvPart.
     ''' </summary>
@@ -869,6 +977,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetInventurPartDataDetailsListCompletedEventHandler(ByVal sender As Object, ByVal e As GetInventurPartDataDetailsListCompletedEventArgs)
     
     ''' <summary>
     ''' PartDataList here is clsInvPartData(), not clsInvPart() as in
@@ -903,6 +1015,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetInventurPartDataDetailsList2CompletedEventHandler(ByVal sender As Object, ByVal e As GetInventurPartDataDetailsList2CompletedEventArgs)
+    
     ''' <summary>
     ''' Same layout and element type as GetInventurPartDataDetailsList, bound to a separate
     ''' operation.
@@ -935,6 +1051,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub UpdatePartBestandCompletedEventHandler(ByVal sender As Object, ByVal e As UpdatePartBestandCompletedEventArgs)
+    
     ''' <summary>
     ''' Only slot 0 is read: the Boolean Result of UpdatePartBestand.
     ''' </summary>
@@ -958,6 +1078,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub InsertPartBestandDataCompletedEventHandler(ByVal sender As Object, ByVal e As InsertPartBestandDataCompletedEventArgs)
     
     ''' <summary>
     ''' Only slot 0 is read: the Boolean Result of InsertPartBestandData.
@@ -983,6 +1107,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub DeletePartBestandDataCompletedEventHandler(ByVal sender As Object, ByVal e As DeletePartBestandDataCompletedEventArgs)
+    
     ''' <summary>
     ''' Only slot 0 is read: the Boolean Result of DeletePartBestandData.
     ''' </summary>
@@ -1006,6 +1134,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetOrderCamListFromCustomerCompletedEventHandler(ByVal sender As Object, ByVal e As GetOrderCamListFromCustomerCompletedEventArgs)
     
     ''' <summary>
     ''' Layout for GetOrderCamListFromCustomer: 0 is Result, 1 is CamList, an array of
@@ -1038,6 +1170,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub SetOrderCamListToCustomerCompletedEventHandler(ByVal sender As Object, ByVal e As SetOrderCamListToCustomerCompletedEventArgs)
     
     ''' <summary>
     ''' CamList here is Integer(), not clsCamForList() as in

@@ -10,6 +10,10 @@ Imports System.Xml.Serialization
 
 Namespace LandatorDBService
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub SetOrderCamListToNullCompletedEventHandler(ByVal sender As Object, ByVal e As SetOrderCamListToNullCompletedEventArgs)
+    
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -71,6 +75,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub SetOrderCamListOrderFinishedDateCompletedEventHandler(ByVal sender As Object, ByVal e As SetOrderCamListOrderFinishedDateCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -108,6 +116,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetBookListCompletedEventHandler(ByVal sender As Object, ByVal e As GetBookListCompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -148,6 +160,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetNewTipIDsCompletedEventHandler(ByVal sender As Object, ByVal e As GetNewTipIDsCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -178,6 +194,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetNewTipIDsV2CompletedEventHandler(ByVal sender As Object, ByVal e As GetNewTipIDsV2CompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -204,6 +224,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetTipTextCompletedEventHandler(ByVal sender As Object, ByVal e As GetTipTextCompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -233,6 +257,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetTipTextV2CompletedEventHandler(ByVal sender As Object, ByVal e As GetTipTextV2CompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -258,6 +286,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetSNrSuggestionCompletedEventHandler(ByVal sender As Object, ByVal e As GetSNrSuggestionCompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -290,6 +322,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetSNrSuggestionA3CompletedEventHandler(ByVal sender As Object, ByVal e As GetSNrSuggestionA3CompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -316,6 +352,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub SetLensVersion2CompletedEventHandler(ByVal sender As Object, ByVal e As SetLensVersion2CompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -357,6 +397,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub SetLensVersion1CompletedEventHandler(ByVal sender As Object, ByVal e As SetLensVersion1CompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -390,6 +434,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub SetPrimeLight0CompletedEventHandler(ByVal sender As Object, ByVal e As SetPrimeLight0CompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -427,6 +475,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub SetPrimeLight1CompletedEventHandler(ByVal sender As Object, ByVal e As SetPrimeLight1CompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -460,6 +512,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLensVersionCompletedEventHandler(ByVal sender As Object, ByVal e As GetLensVersionCompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -497,6 +553,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub CreateNewDeviceCompletedEventHandler(ByVal sender As Object, ByVal e As CreateNewDeviceCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -532,6 +592,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub TestNewSNrCompletedEventHandler(ByVal sender As Object, ByVal e As TestNewSNrCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -560,6 +624,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub InsertNewDeviceCompletedEventHandler(ByVal sender As Object, ByVal e As InsertNewDeviceCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -585,6 +653,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub Check4LngUpdateCompletedEventHandler(ByVal sender As Object, ByVal e As Check4LngUpdateCompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -635,6 +707,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub Check4LngUpdateV2CompletedEventHandler(ByVal sender As Object, ByVal e As Check4LngUpdateV2CompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -676,6 +752,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLngFileCompletedEventHandler(ByVal sender As Object, ByVal e As GetLngFileCompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -722,6 +802,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLngFileV2CompletedEventHandler(ByVal sender As Object, ByVal e As GetLngFileV2CompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -765,6 +849,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub Check4UpdateCompletedEventHandler(ByVal sender As Object, ByVal e As Check4UpdateCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -790,6 +878,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetTimeLimitCompletedEventHandler(ByVal sender As Object, ByVal e As GetTimeLimitCompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -839,6 +931,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetTimeLimit2CompletedEventHandler(ByVal sender As Object, ByVal e As GetTimeLimit2CompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -884,6 +980,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub ValidateDistributorLoginCompletedEventHandler(ByVal sender As Object, ByVal e As ValidateDistributorLoginCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -909,6 +1009,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub CreateLicenceCompletedEventHandler(ByVal sender As Object, ByVal e As CreateLicenceCompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -938,6 +1042,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub CreateLicencePdfplusCompletedEventHandler(ByVal sender As Object, ByVal e As CreateLicencePdfplusCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -965,6 +1073,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub InsertHistoryCompletedEventHandler(ByVal sender As Object, ByVal e As InsertHistoryCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -990,6 +1102,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetDistributorListCompletedEventHandler(ByVal sender As Object, ByVal e As GetDistributorListCompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -1028,6 +1144,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetCustomerSalesListCompletedEventHandler(ByVal sender As Object, ByVal e As GetCustomerSalesListCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1064,6 +1184,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub CompleteBuyCompletedEventHandler(ByVal sender As Object, ByVal e As CompleteBuyCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1089,6 +1213,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetHistoryListCompletedEventHandler(ByVal sender As Object, ByVal e As GetHistoryListCompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -1125,6 +1253,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetBundleActionListCompletedEventHandler(ByVal sender As Object, ByVal e As GetBundleActionListCompletedEventArgs)
     
     '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -1164,6 +1296,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetExcatScanLicenceCountCompletedEventHandler(ByVal sender As Object, ByVal e As GetExcatScanLicenceCountCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1200,6 +1336,10 @@ Namespace LandatorDBService
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLandatorDetailsCompletedEventHandler(ByVal sender As Object, ByVal e As GetLandatorDetailsCompletedEventArgs)
+    
+    '''<remarks/>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -1232,6 +1372,494 @@ Namespace LandatorDBService
                 ' A reference cast: Nothing stays Nothing, and the object returned is the stored
                 ' one, so changes to it show in later reads.
                 Return CType(Me.results(1),clsLandatorDetails)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub UpdateLandatorDetailsCompletedEventHandler(ByVal sender As Object, ByVal e As UpdateLandatorDetailsCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class UpdateLandatorDetailsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetDistributorPricesCompletedEventHandler(ByVal sender As Object, ByVal e As GetDistributorPricesCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class GetDistributorPricesCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+        
+        '''<remarks/>
+        Public ReadOnly Property landator_prices() As clsLandatorPrices
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),clsLandatorPrices)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLabelTextsCompletedEventHandler(ByVal sender As Object, ByVal e As GetLabelTextsCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class GetLabelTextsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+        
+        '''<remarks/>
+        Public ReadOnly Property label_txts() As clsLandatorLabel
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),clsLandatorLabel)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLandatorReadyPriceCompletedEventHandler(ByVal sender As Object, ByVal e As GetLandatorReadyPriceCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class GetLandatorReadyPriceCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+        
+        '''<remarks/>
+        Public ReadOnly Property ready_price() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),String)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetBundlePricesCompletedEventHandler(ByVal sender As Object, ByVal e As GetBundlePricesCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class GetBundlePricesCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+        
+        '''<remarks/>
+        Public ReadOnly Property retail() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),String)
+            End Get
+        End Property
+        
+        '''<remarks/>
+        Public ReadOnly Property dealer() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(2),String)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLicenceCompletedEventHandler(ByVal sender As Object, ByVal e As GetLicenceCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class GetLicenceCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),String)
+            End Get
+        End Property
+        
+        '''<remarks/>
+        Public ReadOnly Property strErrorMsg() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),String)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLicenceInternCompletedEventHandler(ByVal sender As Object, ByVal e As GetLicenceInternCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class GetLicenceInternCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),String)
+            End Get
+        End Property
+        
+        '''<remarks/>
+        Public ReadOnly Property strErrorMsg() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),String)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLicenceDetailsCompletedEventHandler(ByVal sender As Object, ByVal e As GetLicenceDetailsCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class GetLicenceDetailsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+        
+        '''<remarks/>
+        Public ReadOnly Property licence_details() As clsLicence
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),clsLicence)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub SaveCustomerNoteCompletedEventHandler(ByVal sender As Object, ByVal e As SaveCustomerNoteCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class SaveCustomerNoteCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+        
+        '''<remarks/>
+        Public ReadOnly Property c_note() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),String)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub SaveNoteCompletedEventHandler(ByVal sender As Object, ByVal e As SaveNoteCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class SaveNoteCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+        
+        '''<remarks/>
+        Public ReadOnly Property note() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),String)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub SaveHistNoteCompletedEventHandler(ByVal sender As Object, ByVal e As SaveHistNoteCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class SaveHistNoteCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+        
+        '''<remarks/>
+        Public ReadOnly Property note() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),String)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub CloseServiceCaseCompletedEventHandler(ByVal sender As Object, ByVal e As CloseServiceCaseCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class CloseServiceCaseCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub ChangeCustomerCompletedEventHandler(ByVal sender As Object, ByVal e As ChangeCustomerCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class ChangeCustomerCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub BuyProductCompletedEventHandler(ByVal sender As Object, ByVal e As BuyProductCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class BuyProductCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, _
+                ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+        
+        '''<remarks/>
+        Public ReadOnly Property strErrorMsg() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(1),String)
             End Get
         End Property
     End Class

@@ -1463,6 +1463,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLandatorListCompletedEventHandler(ByVal sender As Object, ByVal e As GetLandatorListCompletedEventArgs)
+    
     ''' <summary>
     ''' Each property calls RaiseExceptionIfNecessary first. It throws TargetInvocationException
     ''' wrapping Error if the call failed, or InvalidOperationException if the call was cancelled.
@@ -1505,6 +1509,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetLandatorList2CompletedEventHandler(ByVal sender As Object, ByVal e As GetLandatorList2CompletedEventArgs)
+    
     ''' <summary>
     ''' This class has the same shape as GetLandatorListCompletedEventArgs but stays a separate
     ''' type, because each operation has its own completion args class. Changing one does not change
@@ -1537,6 +1545,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetCamSumsCompletedEventHandler(ByVal sender As Object, ByVal e As GetCamSumsCompletedEventArgs)
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -1580,6 +1592,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GenerateTranCompletedEventHandler(ByVal sender As Object, ByVal e As GenerateTranCompletedEventArgs)
+    
     ''' <summary>
     ''' tran at index 1 is the operation's only out parameter. It is Nothing when the reply lacks
     ''' it.
@@ -1612,6 +1628,10 @@ Namespace LandatorDBService
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub SetBookDateCompletedEventHandler(ByVal sender As Object, ByVal e As SetBookDateCompletedEventArgs)
+    
     ''' <summary>
     ''' This operation has no out parameters, so only the Boolean return value is exposed. Reading
     ''' it still throws if the call failed or was cancelled.
@@ -1636,6 +1656,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetServiceTextListCompletedEventHandler(ByVal sender As Object, ByVal e As GetServiceTextListCompletedEventArgs)
     
     ''' <summary>
     ''' service_text_list at index 1 is Nothing when the reply has no list element.
@@ -1667,6 +1691,10 @@ Namespace LandatorDBService
             End Get
         End Property
     End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub GetOpenServiceListCompletedEventHandler(ByVal sender As Object, ByVal e As GetOpenServiceListCompletedEventArgs)
     
     ''' <summary>
     ''' hist_list holds clsServiceCase items, not clsHistory, despite its name.
