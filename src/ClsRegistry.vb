@@ -239,13 +239,12 @@ Public Class ClsRegistry
     End Function
 
     ''' <summary>
-    ''' The copy runs first so the old key is only removed once the new one is filled. DeleteSubKey
-    ''' (not the Tree variant) throws if the old key has child keys, and by then the copy already
-    ''' exists.
+    ''' The copy runs first so the old key is only removed once the new one is filled. The old key
+    ''' goes with its child keys, which the copy has taken along.
     ''' </summary>
     Public Sub RenameSubKey(ByVal parentKey As RegistryKey, ByVal subKeyName As String, ByVal newSubKeyName As String)
         CopyKey(parentKey, subKeyName, newSubKeyName)
-        parentKey.DeleteSubKey(subKeyName)
+        parentKey.DeleteSubKeyTree(subKeyName)
     End Sub
 
     Private Function CopyKey(ByVal parentKey As RegistryKey, ByVal keyNameToCopy As String, ByVal newKeyName As String) As Boolean
