@@ -8,10 +8,10 @@ Public Class Form1Tests
     Implements IDisposable
 
     Private Const TwainKey As String = "HKCU\Software\Telratro\landator5\twain"
-    Private ReadOnly Registry As New ClsRegistry
+    Private ReadOnly gRegistry As New ClsRegistry
 
     Private Function Stored(ByVal ValueName As String) As String
-        Return Registry.GetStrValue(TwainKey, ValueName, Nothing, True)
+        Return gRegistry.GetStrValue(TwainKey, ValueName, Nothing, True)
     End Function
 
     Private Shared Function Shown() As Form1
@@ -25,7 +25,7 @@ Public Class Form1Tests
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(TwainKey.Substring(5), False)
+        Registry.CurrentUser.DeleteSubKeyTree(TwainKey.Substring(5), False)
     End Sub
 
     <Theory>
@@ -33,8 +33,8 @@ Public Class Form1Tests
     <InlineData("0", "1", False, 50, False)>
     <InlineData(Nothing, Nothing, False, 50, False)>
     Public Sub Start_ShowsStoredContrastAndLaser(ByVal contrast As String, ByVal laser As String, ByVal contrastSet As Boolean, ByVal slider As Integer, ByVal laserOff As Boolean)
-        If contrast IsNot Nothing Then Registry.WriteStrValue(TwainKey, "GUILESS_CONTRAST", contrast, True)
-        If laser IsNot Nothing Then Registry.WriteStrValue(TwainKey, "GUILESS_LASER", laser, True)
+        If contrast IsNot Nothing Then gRegistry.WriteStrValue(TwainKey, "GUILESS_CONTRAST", contrast, True)
+        If laser IsNot Nothing Then gRegistry.WriteStrValue(TwainKey, "GUILESS_LASER", laser, True)
         Using form As Form1 = Shown()
             Assert.Equal("Landator Twain GUILESS settings", form.Text)
             Assert.Equal(contrastSet, Find(Of CheckBox)(form, "CheckBox1").Checked)
@@ -103,9 +103,9 @@ Public Class Form1Tests
                      "GUILESS_MANUALSELECTION", "GUILESS_MS_LEFT", "GUILESS_MS_TOP", "GUILESS_MS_RIGHT", "GUILESS_MS_BOTTOM",
                      "GUILESS_CONTRAST", "GUILESS_LASER", "GUILESS_WHITEBALANCE"}
         For Each name In names
-            Registry.WriteStrValue(TwainKey, name, "1", True)
+            gRegistry.WriteStrValue(TwainKey, name, "1", True)
         Next
-        Registry.WriteStrValue(TwainKey, "OTHER", "kept", True)
+        gRegistry.WriteStrValue(TwainKey, "OTHER", "kept", True)
         Using form As Form1 = Shown()
             CType(form.Controls("Button1"), Button).PerformClick()
         End Using
