@@ -217,7 +217,7 @@ Public Class ClsRegistry
     End Sub
 
     Public Sub RenameSubKey(ByVal strSubKey As String, ByVal strNewSubKey As String)
-        ' Opened writable because DeleteSubKey on this parent needs write access.
+        ' Opened writable because DeleteSubKeyTree on this parent needs write access.
         Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey(LandatorDefaultPath, True)
         RenameSubKey(key, strSubKey, strNewSubKey)
         key.Close()
@@ -260,6 +260,7 @@ Public Class ClsRegistry
             RecurseCopyKey(sourceKey, destinationKey)
             sourceKey.Close()
         End If
+        destinationKey.Close()
         Return True
     End Function
 
@@ -279,6 +280,8 @@ Public Class ClsRegistry
             Dim sourceSubKey As RegistryKey = sourceKey.OpenSubKey(sourceSubKeyName)
             Dim destSubKey As RegistryKey = destinationKey.CreateSubKey(sourceSubKeyName)
             RecurseCopyKey(sourceSubKey, destSubKey)
+            sourceSubKey.Close()
+            destSubKey.Close()
         Next
     End Sub
 
