@@ -1,14 +1,12 @@
 #!/usr/bin/env bash
 # Builds every project of ObvaNix.slnx, starts the Landator DB service stand-in for the tests on
-# port 8732 (see tests/App.config), runs the xunit tests under Mono, in a virtual X display where
-# there is none, and stops the stand-in. The runner is the copy in the tests' output folder, whose
+# port 8732 (see tests/App.config), runs the xunit tests under Mono in a virtual X display of their
+# own, so a set but unreachable DISPLAY does not matter, and stops the stand-in. The runner is the copy in the tests' output folder, whose
 # config is tests/App.config.
 set -euo pipefail
 cd "$(dirname "$0")/.."
 
 dotnet build ObvaNix.slnx
-display=()
-[ -n "${DISPLAY:-}" ] || display=(xvfb-run -a)
 
 mono stubs/LandatorDBService/bin/Debug/net48/LandatorDBServiceStub.exe 8732 tester secret &
 stub=$!
@@ -16,7 +14,7 @@ trap 'kill $stub' EXIT
 for _ in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/8732) 2>/dev/null && break; sleep 0.2; done
 
 status=0
-"${display[@]}" mono tests/bin/Debug/net48/xunit.console.exe tests/bin/Debug/net48/ObvaNix.Tests.dll -noappdomain | tee tests/bin/last-run.txt || status=$?
+xvfb-run -a mono tests/bin/Debug/net48/xunit.console.exe tests/bin/Debug/net48/ObvaNix.Tests.dll -noappdomain | tee tests/bin/last-run.txt || status=$?
 # xunit's summary "Total: T, Errors: E, Failed: F, Skipped: S" as one plain closing line.
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' tests/bin/last-run.txt |
     while read -r total errors failed skipped; do
