@@ -1,8 +1,8 @@
 #!/usr/bin/env bash
 # Builds every project of ObvaNix.slnx, starts the Landator DB service stand-in for the tests on
 # port 8732 (see tests/App.config), runs the xunit tests under Mono in a virtual X display of their
-# own, so a set but unreachable DISPLAY does not matter, and stops the stand-in. The runner is the copy in the tests' output folder, whose
-# config is tests/App.config.
+# own, so a set but unreachable DISPLAY does not matter, and stops the stand-in. The runner is the
+# copy in the tests' output folder, whose config is tests/App.config.
 set -euo pipefail
 cd "$(dirname "$0")/.."
 
