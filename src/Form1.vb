@@ -48,7 +48,7 @@ Public Class Form1
         ' and a stored value outside that range makes the Value assignment throw.
         If Not (GetRegSetting("GUILESS_CONTRAST", "0") = "0") Then
             CheckBox1.Checked = True
-            TrackBar1.Value = CInt(CLng(GetRegSetting("GUILESS_CONTRAST", "0")))
+            TrackBar1.Value = CInt(GetRegSetting("GUILESS_CONTRAST", "0"))
         End If
 
         ' The mapping is inverted: "0" means laser off and checks "Laser always off", "1" unchecks
@@ -172,10 +172,7 @@ Public Class Form1
     End Sub
 
     Private Function GetRegSetting(ByVal strValueName As String, ByVal strDefaultValue As String) As String
-        Dim myResult As String
-        myResult = ""
-        myResult = gRegistry.GetStrValue("HKCU\Software\Telratro\landator5\twain", strValueName, strDefaultValue, True)
-        Return myResult
+        Return gRegistry.GetStrValue("HKCU\Software\Telratro\landator5\twain", strValueName, strDefaultValue, True)
     End Function
 
     Private Sub SetRegSetting(ByVal strValueName As String, ByVal strVal As String)
