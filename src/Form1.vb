@@ -165,10 +165,10 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub DeleteRegSetting(ByVal strValue As String)
+    Private Sub DeleteRegSetting(ByVal strValueName As String)
         ' The "HKCU" prefix together with True sends the call to CurrentUser with the prefix
         ' stripped. If the twain key is missing it is created.
-        gRegistry.DeleteStrValue("HKCU\Software\Telratro\landator5\twain", strValue, True)
+        gRegistry.DeleteStrValue("HKCU\Software\Telratro\landator5\twain", strValueName, True)
     End Sub
 
     Private Function GetRegSetting(ByVal strValueName As String, ByVal strDefaultValue As String) As String
