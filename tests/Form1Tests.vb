@@ -107,7 +107,7 @@ Public Class Form1Tests
         Next
         gRegistry.WriteStrValue(TwainKey, "OTHER", "kept", True)
         Using form As Form1 = Shown()
-            CType(form.Controls("Button1"), Button).PerformClick()
+            Find(Of Button)(form, "Button1").PerformClick()
         End Using
         Assert.All(names, Sub(name) Assert.Null(Stored(name)))
         Assert.Equal("kept", Stored("OTHER"))
